@@ -61,6 +61,17 @@ Public Class SurgicalSiteInfectionTests
     End Sub
 
     <Fact>
+    Public Sub ServesTheScriptsAndThePickersStylesheetThatTheHeadNames()
+        Dim page = Open("pt_no=PT77&OPIP=OP&VisitNo=V77")
+        Dim files = Regex.Matches(page, "<script src=""\.\.(/[^""]+)""|href=""\.\.(/CSS/jquery\.datetimepicker\.css)""")
+        Assert.Equal(3, files.Count)
+        For Each file As Match In files
+            Assert.NotEmpty(Download(file.Groups(1).Value & file.Groups(2).Value))
+        Next
+        Assert.Contains("$(""#txtProDate"").datetimepicker({ format: 'd/m/Y h:i A' });", page)
+    End Sub
+
+    <Fact>
     Public Sub SavesTheFormAndReopensItForThatVisitAlone()
         Dim patient = NewPatient()
         Assert.Contains("alert('Saved Successfully.');", Click(patient & "&OPIP=IP&IpNo=I1&VisitNo=V1", "btnSave", Filled("first")))

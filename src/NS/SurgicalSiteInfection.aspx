@@ -10,6 +10,8 @@
     <link href="../css/EMRStyle.css" rel="stylesheet" type="text/css" />
     <link href="../css/EMRPatientRecord.css" rel="stylesheet" type="text/css" />
         <link href="../CSS/jquery.datetimepicker.css" rel="stylesheet" type="text/css" />
+    <script src="../Scripts/jquery.min.js" type="text/javascript"></script>
+    <script src="../Scripts/jquery.datetimepicker.full.min.js" type="text/javascript"></script>
    <style>
        .GridPager a, .GridPager span
         {
@@ -55,6 +57,11 @@
             }
 
             window.parent.$("#divTreatmentprint").attr("src", '../EMR/PrintPreview.aspx?Page=POLICEINTIMATION&Pt_No=' + '<%=HttpUtility.JavaScriptStringEncode(Request("pt_no"))%>' + '&VisitNo=' + VstIpNo + '&DoCode=' + '<%=HttpUtility.JavaScriptStringEncode(Request("DoCode"))%>');
+        }
+
+        // ASP.NET AJAX calls pageLoad when the page loads and after each async postback of UpdatePanel1.
+        function pageLoad() {
+            $("#txtProDate").datetimepicker({ format: 'd/m/Y h:i A' });
         }
     </script>
 </head>
