@@ -9,7 +9,8 @@ run=${TMPDIR:-/tmp}/ssi-site-$port
 dotnet build src/App.vbproj -nologo -v quiet
 npm install --no-package-lock --no-audit --no-fund --silent
 mkdir -p src/Scripts src/CSS
-cp node_modules/jquery/dist/jquery.min.js node_modules/jquery-datetimepicker/build/jquery.datetimepicker.full.min.js src/Scripts/
+cp node_modules/jquery/dist/jquery.min.js node_modules/php-date-formatter/js/php-date-formatter.min.js \
+    node_modules/jquery-mousewheel/jquery.mousewheel.min.js node_modules/jquery-datetimepicker/build/jquery.datetimepicker.min.js src/Scripts/
 cp node_modules/jquery-datetimepicker/jquery.datetimepicker.css src/CSS/
 [ -f src/App_Data/EMR.db ] || sqlite3 src/App_Data/EMR.db < src/App_Data/SurgicalSiteInfection.sql
 

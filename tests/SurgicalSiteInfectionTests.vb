@@ -64,7 +64,7 @@ Public Class SurgicalSiteInfectionTests
     Public Sub ServesTheScriptsAndThePickersStylesheetThatTheHeadNames()
         Dim page = Open("pt_no=PT77&OPIP=OP&VisitNo=V77")
         Dim files = Regex.Matches(page, "<script src=""\.\.(/[^""]+)""|href=""\.\.(/CSS/jquery\.datetimepicker\.css)""")
-        Assert.Equal(3, files.Count)
+        Assert.Equal(5, files.Count)
         For Each file As Match In files
             Assert.NotEmpty(Download(file.Groups(1).Value & file.Groups(2).Value))
         Next

@@ -11,7 +11,9 @@
     <link href="../css/EMRPatientRecord.css" rel="stylesheet" type="text/css" />
         <link href="../CSS/jquery.datetimepicker.css" rel="stylesheet" type="text/css" />
     <script src="../Scripts/jquery.min.js" type="text/javascript"></script>
-    <script src="../Scripts/jquery.datetimepicker.full.min.js" type="text/javascript"></script>
+    <script src="../Scripts/php-date-formatter.min.js" type="text/javascript"></script>
+    <script src="../Scripts/jquery.mousewheel.min.js" type="text/javascript"></script>
+    <script src="../Scripts/jquery.datetimepicker.min.js" type="text/javascript"></script>
    <style>
        .GridPager a, .GridPager span
         {
