@@ -15,10 +15,7 @@ Namespace ASP
             Me.AppRelativeVirtualPath = "~/NS/SurgicalSiteInfection.aspx"
             If Not __initialized Then
                 __stringResource = Me.ReadStringResource()
-                Dim dependencies(1) As String
-                dependencies(0) = "~/NS/SurgicalSiteInfection.aspx"
-                dependencies(1) = "~/NS/SurgicalSiteInfection.aspx.vb"
-                __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                __fileDependencies = Me.GetWrappedFileDependencies({"~/NS/SurgicalSiteInfection.aspx", "~/NS/SurgicalSiteInfection.aspx.vb"})
                 __initialized = True
             End If
             Me.Server.ScriptTimeout = 30000000
@@ -86,20 +83,13 @@ Namespace ASP
             Dim head As New HtmlHead("head")
             Me.Head1 = head
             head.ID = "Head1"
-            Dim title As HtmlTitle = Me.__BuildControl__control2()
-            Dim link1, link2, link3, link4, link5 As HtmlLink
             Dim parser As IParserAccessor = head
-            parser.AddParsedSubObject(title)
-            link1 = Me.__BuildControl__control3()
-            parser.AddParsedSubObject(link1)
-            link2 = Me.__BuildControl__control4()
-            parser.AddParsedSubObject(link2)
-            link3 = Me.__BuildControl__control5()
-            parser.AddParsedSubObject(link3)
-            link4 = Me.__BuildControl__control6()
-            parser.AddParsedSubObject(link4)
-            link5 = Me.__BuildControl__control7()
-            parser.AddParsedSubObject(link5)
+            parser.AddParsedSubObject(Me.__BuildControl__control2())
+            parser.AddParsedSubObject(Me.__BuildControl__control3())
+            parser.AddParsedSubObject(Me.__BuildControl__control4())
+            parser.AddParsedSubObject(Me.__BuildControl__control5())
+            parser.AddParsedSubObject(Me.__BuildControl__control6())
+            parser.AddParsedSubObject(Me.__BuildControl__control7())
             head.SetRenderMethodDelegate(New RenderMethod(AddressOf Me.__RenderHead1))
             Return head
         End Function
@@ -404,65 +394,45 @@ Namespace ASP
         Private Sub __BuildControl__control9(ByVal __ctrl As Control)
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7279, 1114, True))
-            Dim procedureInput As HtmlInputText = Me.__BuildControltxtProcedure()
-            parser.AddParsedSubObject(procedureInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtProcedure())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8393, 323, True))
-            Dim proDateInput As HtmlInputText = Me.__BuildControltxtProDate()
-            parser.AddParsedSubObject(proDateInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtProDate())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8716, 11915, True))
-            Dim durationInput As HtmlInputText = Me.__BuildControltxtDur()
-            parser.AddParsedSubObject(durationInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtDur())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20631, 322, True))
-            Dim whetherInput As HtmlInputText = Me.__BuildControltxtWhether()
-            parser.AddParsedSubObject(whetherInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtWhether())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20953, 2440, True))
-            Dim dmInput As HtmlInputText = Me.__BuildControltxtDm()
-            parser.AddParsedSubObject(dmInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtDm())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td><b>Glycosylated</b></td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "))
-            Dim hbInput As HtmlInputText = Me.__BuildControltxtHb()
-            parser.AddParsedSubObject(hbInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtHb())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23393, 360, True))
-            Dim obesityInput As HtmlInputText = Me.__BuildControltxtObsety()
-            parser.AddParsedSubObject(obesityInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtObsety())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td><b>Anemia</b></td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "))
-            Dim anemiaInput As HtmlInputText = Me.__BuildControltxtAnemia()
-            parser.AddParsedSubObject(anemiaInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtAnemia())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23753, 479, True))
-            Dim infectionInput As HtmlInputText = Me.__BuildControltxtInfection()
-            parser.AddParsedSubObject(infectionInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtInfection())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24232, 333, True))
-            Dim stayInput As HtmlInputText = Me.__BuildControltxtstay()
-            parser.AddParsedSubObject(stayInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtstay())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24565, 340, True))
-            Dim clinicalInput As HtmlInputText = Me.__BuildControltxtCli()
-            parser.AddParsedSubObject(clinicalInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtCli())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24905, 354, True))
-            Dim routineInput As HtmlInputText = Me.__BuildControltxtRout()
-            parser.AddParsedSubObject(routineInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtRout())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(25259, 338, True))
-            Dim observationsInput As HtmlInputText = Me.__BuildControltxtObs()
-            parser.AddParsedSubObject(observationsInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtObs())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(25597, 349, True))
-            Dim antibioticsInput As HtmlInputText = Me.__BuildControltxtAnti()
-            parser.AddParsedSubObject(antibioticsInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtAnti())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(25946, 331, True))
-            Dim prophylacticInput As HtmlInputText = Me.__BuildControltxtProp()
-            parser.AddParsedSubObject(prophylacticInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtProp())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(26277, 2279, True))
-            Dim symptomsInput As HtmlInputText = Me.__BuildControltxtSym()
-            parser.AddParsedSubObject(symptomsInput)
+            parser.AddParsedSubObject(Me.__BuildControltxtSym())
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(28556, 2496, True))
-            Dim saveButton As HtmlInputButton = Me.__BuildControlbtnSave()
-            parser.AddParsedSubObject(saveButton)
+            parser.AddParsedSubObject(Me.__BuildControlbtnSave())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-            Dim loadButton As HtmlInputButton = Me.__BuildControlbtnPILoad()
-            parser.AddParsedSubObject(loadButton)
+            parser.AddParsedSubObject(Me.__BuildControlbtnPILoad())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-            Dim arSlnoHidden As HtmlInputHidden = Me.__BuildControlhidArSlno()
-            parser.AddParsedSubObject(arSlnoHidden)
+            parser.AddParsedSubObject(Me.__BuildControlhidArSlno())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-            Dim surNoHidden As HtmlInputHidden = Me.__BuildControlhidSurNo()
-            parser.AddParsedSubObject(surNoHidden)
+            parser.AddParsedSubObject(Me.__BuildControlhidSurNo())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                </div>" & vbCrLf & "            "))
         End Sub
 
@@ -484,10 +454,8 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control10(ByVal __ctrl As UpdatePanelTriggerCollection)
-            Dim saveTrigger As AsyncPostBackTrigger = Me.__BuildControl__control11()
-            __ctrl.Add(saveTrigger)
-            Dim loadTrigger As AsyncPostBackTrigger = Me.__BuildControl__control12()
-            __ctrl.Add(loadTrigger)
+            __ctrl.Add(Me.__BuildControl__control11())
+            __ctrl.Add(Me.__BuildControl__control12())
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -505,19 +473,13 @@ Namespace ASP
             Dim form As New HtmlForm()
             Me.form1 = form
             form.ID = "form1"
-            Dim manager As ScriptManager
-            Dim progress As UpdateProgress
-            Dim panel As UpdatePanel
             Dim parser As IParserAccessor = form
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            manager = Me.__BuildControlScriptManager1()
-            parser.AddParsedSubObject(manager)
+            parser.AddParsedSubObject(Me.__BuildControlScriptManager1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            progress = Me.__BuildControlupdateProgress1()
-            parser.AddParsedSubObject(progress)
+            parser.AddParsedSubObject(Me.__BuildControlupdateProgress1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        <div class=""TitleDisplay"" style=""float: left;"">" & vbCrLf & "            Surgical Site Infection (SSI)" & vbCrLf & "        </div>" & vbCrLf & "        "))
-            panel = Me.__BuildControlUpdatePanel1()
-            parser.AddParsedSubObject(panel)
+            parser.AddParsedSubObject(Me.__BuildControlUpdatePanel1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
             Return form
         End Function
@@ -525,15 +487,11 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControlTree(ByVal __ctrl As ns_surgicalsiteinfection_aspx)
             Me.InitializeCulture()
-            Dim head As HtmlHead
-            Dim form As HtmlForm
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html>" & vbCrLf & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf))
-            head = Me.__BuildControlHead1()
-            parser.AddParsedSubObject(head)
+            parser.AddParsedSubObject(Me.__BuildControlHead1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "<body>" & vbCrLf & "    "))
-            form = Me.__BuildControlform1()
-            parser.AddParsedSubObject(form)
+            parser.AddParsedSubObject(Me.__BuildControlform1())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf))
         End Sub
 
